@@ -1,0 +1,55 @@
+Partial Class frmMainboard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TopSet17 As System.Windows.Forms.Button
+    Friend WithEvents TopSet18 As System.Windows.Forms.Button
+    Friend WithEvents TopSet19 As System.Windows.Forms.Button
+    Friend WithEvents TopSet20 As System.Windows.Forms.Button
+    Friend WithEvents TopSet10 As System.Windows.Forms.Button
+    Friend WithEvents TopSet11 As System.Windows.Forms.Button
+    Friend WithEvents Start_Button As System.Windows.Forms.Button
+    Friend WithEvents MarkCardsButton As System.Windows.Forms.Button
+    Friend WithEvents CashOutButton As System.Windows.Forms.Button
+    Friend WithEvents AutoPlayButton As System.Windows.Forms.Button
+    Friend WithEvents OptionsButton As System.Windows.Forms.Button
+    Friend WithEvents BetOneButton As System.Windows.Forms.Button
+    Friend WithEvents PlayMaxButton As System.Windows.Forms.Button
+    Friend WithEvents CardPayoutLabel0 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel1 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel2 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel3 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel4 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel5 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel6 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel7 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel8 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel9 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel10 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel11 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel12 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel13 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel14 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel15 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel16 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel17 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel18 As System.Windows.Forms.Label
+    Friend WithEvents CardPayoutLabel19 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents OverallBetLabel As System.Windows.Forms.Label
+    Friend WithEvents OverallWonLabel As System.Windows.Forms.Label
+    Friend WithEvents OverallDealtLabel As System.Windows.Forms.Label
+    Friend WithEvents OverallReturnLabel As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GameSpeedBar As System.Windows.Forms.TrackBar
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ToolTips As System.Windows.Forms.ToolTip
+    Friend WithEvents ClearAllCardsButton As System.Windows.Forms.Label
+    Friend WithEvents MarkAllSameButton As System.Windows.Forms.Label
+    Friend WithEvents RandomAllCardsButton As System.Windows.Forms.Label
+    Friend WithEvents RandomThisCardButton As System.Windows.Forms.Label
+End Class
