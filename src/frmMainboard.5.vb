@@ -136,7 +136,7 @@ Partial Public Class frmMainboard
             End If
 
             ' The seed is the whole-day part of the OLE date plus the seconds since midnight.
-            Randomize(Int(Now.ToOADate) + Timer)
+            Randomize(Int(Now.ToOADate) + DateAndTime.Timer)
             ' CInt rounds 8 * Rnd() + 2, and Rnd lies in [0, 1), so the count is 2 to 10 spots.
             ' For example, Rnd 0.05 gives 2.4, which rounds to 2, and Rnd 0.95 gives 9.6, which
             ' rounds to 10.
@@ -184,7 +184,7 @@ Partial Public Class frmMainboard
             Next x
         End If
 
-        Randomize(Int(Now.ToOADate) + Timer)
+        Randomize(Int(Now.ToOADate) + DateAndTime.Timer)
         ' This gives 2 to 10 spots, the same as the all-cards path. A value such as 5.7 rounds to
         ' 6.
         Dim iRndNumber As Integer = CInt(8 * Rnd() + 2)
