@@ -80,7 +80,7 @@ Public Sub RefreshAutoPlay(ByVal ACredits As Double, ByVal ATotalBet As Integer)
     AutoSlider.Maximum = dMaxAutoPlays - 1
     iHighValue = 1
     iLowValue = dMaxAutoPlays
-    dNumberOfPlays = dMaxAutoPlays / 2 'Find Half Way On Track Bar And Print In Number Label
+    dNumberOfPlays = CInt(dMaxAutoPlays / 2) 'Find Half Way On Track Bar And Print In Number Label
     AmountOfAutoPlayLabel.Text = Format(dNumberOfPlays, "###,###,###,##0")
     ' CInt also rounds halves to even. With 13 plays the slider Maximum is 12 and 6.5 sets it to
     ' 6.

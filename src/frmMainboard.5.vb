@@ -37,15 +37,10 @@ Partial Public Class frmMainboard
         bMarkingNumbers = True
         bMarkingCards = True
 
-        If iActiveBoards < 1 Then
+        ' The source card must hold at least two picks before it is copied.
+        If iActiveBoards < 1 OrElse iMarked(iBoardnumber) < 2 Then
             MsgBox("Please Mark 2-10 Numbers Before Selecting This Function", , "Auto Mark Whoa!")
         Else
-
-            ' The source card must hold at least two picks before it is copied.
-            If iMarked(iBoardnumber) < 2 Then
-                MsgBox("Please Mark 2-10 Numbers Before Selecting This Function", , "Auto Mark Whoa!")
-                Return
-            End If
 
             ' Take a snapshot of the current card's picks into bNewMarker before the arrays are
             ' cleared below. Otherwise the copy source would be lost.
@@ -117,7 +112,7 @@ Partial Public Class frmMainboard
         ' 5 needs 50 credits.
         If dCredits < 10 * iMaxBet Then
             MsgBox("You Do Not Have Enough Credits To Mark All Cards")
-            Return
+            GoTo MarkingDone
         End If
 
         For i = 0 To 19
@@ -154,6 +149,7 @@ Partial Public Class frmMainboard
 
         Next
 
+MarkingDone:
         bAutoMarking = False
         iBoardnumber = 0
         Markboard()

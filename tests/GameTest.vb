@@ -18,8 +18,9 @@ Public MustInherit Class GameTest
     Protected ReadOnly oSound As New StringWriter
     Private ReadOnly oConsole As TextWriter = Console.Out
     Private WithEvents tmrAnswer As New Timer With {.Interval = 20}
+    Private ReadOnly oPending As New List(Of Tuple(Of Func(Of Boolean), Action))
 
-    Protected Shared ReadOnly sSaveFile As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "20Card", "20Card", "1.0.0", "Data.dat")
+    Protected Shared ReadOnly sSaveFile As String = Path.Combine(FileIO.SpecialDirectories.CurrentUserApplicationData, "Data.dat")
 
     Protected Sub New()
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
@@ -47,20 +48,49 @@ Public MustInherit Class GameTest
         Return frm
     End Function
 
+    ''' <summary>
+    ''' Does aAction once, as soon as fReady holds, while the game runs or waits on a dialog.
+    ''' </summary>
+    Protected Sub WhenReady(ByVal fReady As Func(Of Boolean), ByVal aAction As Action)
+        oPending.Add(Tuple.Create(fReady, aAction))
+    End Sub
+
+    ''' <summary>
+    ''' Does aAction once on the dialog of type T when it shows.
+    ''' </summary>
+    Protected Sub OnDialog(Of T As Form)(ByVal aAction As Action(Of T))
+        WhenReady(Function() OpenForm(Of T)() IsNot Nothing, Sub() aAction(OpenForm(Of T)()))
+    End Sub
+
+    Protected Shared Function OpenForm(Of T As Form)() As T
+        For Each oForm As Form In Application.OpenForms
+            If TypeOf oForm Is T AndAlso oForm.Visible Then Return CType(oForm, T)
+        Next
+        Return Nothing
+    End Function
+
     Private Sub tmrAnswer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrAnswer.Tick
         For Each oForm As Form In Application.OpenForms
             If oForm.GetType().Name = "MessageBoxForm" Then
                 sMessages.Add(CStr(oForm.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(oForm)))
                 oForm.Close()
-                Exit For
+                Return
+            End If
+        Next
+        For Each oItem In oPending.ToArray()
+            If oItem.Item1.Invoke() Then
+                oPending.Remove(oItem)
+                oItem.Item2.Invoke()
+                Return
             End If
         Next
     End Sub
 
     ''' <summary>
-    ''' A mouse click on a control: down, up, then the click.
+    ''' A mouse click on a control, which must be showing and enabled: down, up, then the click.
     ''' </summary>
     Protected Sub Press(ByVal ctl As Control)
+        Assert.True(ctl.Visible AndAlso ctl.Enabled, ctl.Name & " is not there to press")
         Dim oArgs As New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)
         Raise(ctl, "OnMouseDown", oArgs)
         Raise(ctl, "OnMouseUp", oArgs)
@@ -73,11 +103,22 @@ Public MustInherit Class GameTest
     ''' </summary>
     Protected Sub ClickSpot(ByVal iSpot As Integer)
         Dim iRowTop() As Integer = {117, 163, 211, 258, 333, 380, 427, 473}
-        Raise(frm, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 33 + (iSpot Mod 10) * 56 + 25, iRowTop(iSpot \ 10) + 20, 0))
+        ClickBoard(33 + (iSpot Mod 10) * 56 + 25, iRowTop(iSpot \ 10) + 20)
     End Sub
 
-    Protected Sub KeyPress(ByVal kKey As Keys)
+    Protected Sub ClickBoard(ByVal x As Integer, ByVal y As Integer)
+        Raise(frm, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
+    End Sub
+
+    Protected Sub PressKey(ByVal kKey As Keys)
         Raise(frm, "OnKeyDown", New KeyEventArgs(kKey))
+    End Sub
+
+    ''' <summary>
+    ''' Runs one of frmMainboard's own routines, for the rules no player can set up.
+    ''' </summary>
+    Protected Sub Run(ByVal sRoutine As String)
+        GetType(frmMainboard).GetMethod(sRoutine, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, Nothing)
     End Sub
 
     Protected Shared Sub Raise(ByVal ctl As Control, ByVal sMethod As String, ByVal oArgs As EventArgs)

@@ -1,3 +1,8 @@
+Imports System.IO
+
+''' <summary>
+''' Start and resume, a round and its pay, the draw speed, and the save at close.
+''' </summary>
 Public Class StartAndPlayTests
     Inherits GameTest
 
@@ -6,18 +11,116 @@ Public Class StartAndPlayTests
         StartGame()
         Assert.Equal("5,000", frm.CreditsLabel.Text)
         Assert.Equal("Click Mark Cards.  Mark at least 1 card, and place a bet!", frm.CenterStatusLabel.Text)
+        Assert.False(frm.Start_Button.Enabled)
     End Sub
 
     <Fact>
-    Public Sub RoundTakesTheBetAndCountsTheDeal()
+    Public Sub RoundDrawsTwentyAndPaysTheTableTimesTheBet()
         StartGame()
         FastestDraw()
         MarkCardA(0, 1)
         Press(frm.BetOneButton)
         Press(frm.Start_Button)
-        Assert.Equal(1, dOverallCardsDealt)
+        Dim iHits As Integer = iDrawNumbers.Take(20).Count(Function(n) n <= 1)
+        Dim dWon As Double = If(iHits > 0, dPay(1, iHits - 1), 0)
+        Assert.Equal(iHits, frm.iTotalSpotsHit(0))
+        Assert.Equal(If(iHits > 0, CStr(iHits), ""), frm.TopHitsLabel0.Text)
+        Assert.Equal(5000 - 1 + dWon, dCredits)
+        Assert.Equal("1", frm.OverallBetLabel.Text)
         Assert.Equal("1", frm.OverallDealtLabel.Text)
-        Assert.Equal(5000 - 1 + dOverallCreditsWon, dCredits)
+        Assert.Equal(dWon, dOverallCreditsWon)
+    End Sub
+
+    <Fact>
+    Public Sub RoundWithNothingWonSaysZippo()
+        StartGame()
+        FastestDraw()
+        MarkCardA(0, 1)
+        Press(frm.BetOneButton)
+        Dim dWonBefore As Double
+        For iRound As Integer = 1 To 50
+            dWonBefore = dOverallCreditsWon
+            Press(frm.Start_Button)
+            If dOverallCreditsWon = dWonBefore Then Exit For
+        Next
+        Assert.Equal(dWonBefore, dOverallCreditsWon)
+        Assert.Equal("Zippo!", frm.AmountWonLabel.Text)
+        Assert.Equal("Please Play Again.", frm.CenterStatusLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BetAboveTheCreditsIsRefused()
+        StartGame()
+        MarkCardA(0, 1)
+        Press(frm.BetOneButton)
+        Press(frm.BetOneButton)
+        dCredits = 1
+        Press(frm.Start_Button)
+        Assert.Equal({"Sorry, You need more credits."}, sMessages)
+        Assert.Equal(0, dOverallCardsDealt)
+        Assert.Equal(1, dCredits)
+    End Sub
+
+    <Fact>
+    Public Sub PayIsTheTableTimesTheBetWithCountsCappedAtTen()
+        StartGame()
+        frm.iMarked(0) = 5
+        frm.iTotalSpotsHit(0) = 4
+        frm.iAmountBetPerBoard(0) = 3
+        frm.iMarked(1) = 12
+        frm.iTotalSpotsHit(1) = 5
+        frm.iAmountBetPerBoard(1) = 1
+        Run("PayMe")
+        Assert.Equal(36, frm.dAmountWonPerBoard(0))
+        Assert.Equal(5, frm.dAmountWonPerBoard(1))
+        Assert.Equal("36", frm.CardPayoutLabel0.Text)
+        Assert.Equal("41", frm.AmountWonLabel.Text)
+        Assert.Equal(5041, dCredits)
+        Assert.Equal(41, dOverallCreditsWon)
+    End Sub
+
+    <Fact>
+    Public Sub DrawHoldsEachNumberOnce()
+        GenerateNumbers()
+        Assert.Equal(Enumerable.Range(0, 80), iDrawNumbers.OrderBy(Function(n) n))
+    End Sub
+
+    <Fact>
+    Public Sub SpeedBarSetsThePauseBetweenNumbers()
+        StartGame()
+        MarkCardA(0, 1)
+        Press(frm.BetOneButton)
+        frm.GameSpeedBar.Value = 60
+        Raise(frm.GameSpeedBar, "OnScroll", EventArgs.Empty)
+        Dim oWatch As Stopwatch = Stopwatch.StartNew()
+        Press(frm.Start_Button)
+        Assert.Equal(60, lGameSpeed)
+        Assert.InRange(oWatch.ElapsedMilliseconds, 20 * 60, 20 * 60 * 3)
+    End Sub
+
+    <Fact>
+    Public Sub CloseSavesAndTheNextStartResumes()
+        StartGame()
+        FastestDraw()
+        MarkCardA(0, 1)
+        Press(frm.BetOneButton)
+        Press(frm.BetOneButton)
+        Press(frm.Start_Button)
+        Dim dSavedCredits As Double = dCredits
+        ' Cash Out closes the window, which saves, then ends the program.
+        frm.Close()
+        Assert.True(File.Exists(sSaveFile))
+
+        StartGame(bKeepSave:=True)
+        Assert.Equal(dSavedCredits, dCredits)
+        Assert.Equal(Format(dSavedCredits, "###,###,###,###,##0"), frm.CreditsLabel.Text)
+        Assert.Equal(5, frm.GameSpeedBar.Value)
+        Assert.True(frm.bSpotsMarked(0, 0) AndAlso frm.bSpotsMarked(0, 1))
+        Assert.Equal(2, frm.iMarked(0))
+        Assert.Equal(2, frm.iAmountBetPerBoard(0))
+        Assert.Equal("1", frm.OverallDealtLabel.Text)
+        Assert.Equal("2", frm.OverallBetLabel.Text)
+        Assert.True(frm.Start_Button.Enabled)
     End Sub
 
 End Class
