@@ -4,17 +4,10 @@
 Public Class AutoPlayTests
     Inherits GameTest
 
-    Private Sub MarkAndBet()
-        StartGame()
-        FastestDraw()
-        MarkCardA(0, 1)
-        Press(frm.BetOneButton)
-        Press(frm.BetOneButton)
-    End Sub
-
     <Fact>
     Public Sub RunPlaysTheChosenRoundsAndReportsTheResult()
-        MarkAndBet()
+        StartGame()
+        MarkAndBet(2)
         Dim sOffered As String = Nothing
         OnDialog(Of frmAutoPlay)(Sub(oDialog)
                                      sOffered = oDialog.AmountOfAutoPlayLabel.Text
@@ -37,7 +30,8 @@ Public Class AutoPlayTests
 
     <Fact>
     Public Sub EscapeStopsAutoPlayEarly()
-        MarkAndBet()
+        StartGame()
+        MarkAndBet(2)
         OnDialog(Of frmAutoPlay)(Sub(oDialog)
                                      oDialog.AutoSlider.Value = 200
                                      Raise(oDialog.AutoSlider, "OnScroll", EventArgs.Empty)
@@ -51,7 +45,8 @@ Public Class AutoPlayTests
 
     <Fact>
     Public Sub CancelChangesNothing()
-        MarkAndBet()
+        StartGame()
+        MarkAndBet(2)
         SaveSetting("20Card", "Options", "FastMode", "False")
         dCredits = 2000000
         Dim iMaximum As Integer
@@ -72,7 +67,8 @@ Public Class AutoPlayTests
 
     <Fact>
     Public Sub TooFewCreditsForTwoPlaysWarns()
-        MarkAndBet()
+        StartGame()
+        MarkAndBet(2)
         dCredits = 5
         Press(frm.AutoPlayButton)
         Assert.Equal({"Sorry You Do Not Have Enough Money For AutoPlay"}, sMessages)

@@ -26,10 +26,7 @@ Public Class BettingTests
     <Fact>
     Public Sub FirstBetOneAfterARoundStartsAFreshBet()
         StartGame()
-        FastestDraw()
-        MarkCardA(0, 1)
-        Press(frm.BetOneButton)
-        Press(frm.BetOneButton)
+        MarkAndBet(2)
         Press(frm.Start_Button)
         Press(frm.BetOneButton)
         Assert.Equal(1, frm.iAmountBetPerBoard(0))

@@ -136,6 +136,26 @@ Public MustInherit Class GameTest
     End Sub
 
     ''' <summary>
+    ''' The fastest draw, spots 0 and 1 marked on card A, and iBets presses of Bet One.
+    ''' </summary>
+    Protected Sub MarkAndBet(ByVal iBets As Integer)
+        FastestDraw()
+        MarkCardA(0, 1)
+        For iPress As Integer = 1 To iBets
+            Press(frm.BetOneButton)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A card's count of marks and hits and its bet, as a round leaves them for PayMe.
+    ''' </summary>
+    Protected Sub SetCard(ByVal iCard As Integer, ByVal iMarks As Integer, ByVal iHits As Integer, ByVal iBet As Integer)
+        frm.iMarked(iCard) = iMarks
+        frm.iTotalSpotsHit(iCard) = iHits
+        frm.iAmountBetPerBoard(iCard) = iBet
+    End Sub
+
+    ''' <summary>
     ''' The draw speed bar moved to its fastest, as a player would before a round.
     ''' </summary>
     Protected Sub FastestDraw()

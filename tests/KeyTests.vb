@@ -7,9 +7,7 @@ Public Class KeyTests
     <Fact>
     Public Sub SpaceBarPaysTheWinAtOnce()
         StartGame()
-        frm.iMarked(0) = 5
-        frm.iTotalSpotsHit(0) = 4
-        frm.iAmountBetPerBoard(0) = 10
+        SetCard(0, 5, 4, 10)
         WhenReady(Function() frm.CenterStatusLabel.Text.StartsWith("Press The Space Bar"), Sub() PressKey(Keys.Space))
         Dim oWatch As Stopwatch = Stopwatch.StartNew()
         Run("PayMe")
@@ -18,13 +16,6 @@ Public Class KeyTests
         Assert.Equal("Winner Paid 120. Please Play Again.", frm.CenterStatusLabel.Text)
         Assert.Equal(5120, dCredits)
         Assert.False(bPayNow)
-    End Sub
-
-    Private Sub PlayARound()
-        FastestDraw()
-        MarkCardA(0, 1)
-        Press(frm.BetOneButton)
-        Press(frm.Start_Button)
     End Sub
 
     Private Sub Type(ByVal ParamArray kKeys() As Keys)
@@ -45,7 +36,8 @@ Public Class KeyTests
         StartGame()
         TypeGreedyCode()
         Assert.Equal(5000, dCredits)
-        PlayARound()
+        MarkAndBet(1)
+        Press(frm.Start_Button)
         Dim dBefore As Double = dCredits
         TypeGreedyCode()
         Assert.Equal({"Here Greedy One"}, sMessages)
@@ -56,7 +48,8 @@ Public Class KeyTests
     <Fact>
     Public Sub SumPassingThroughTheMaxBetCodeEndsTheEntry()
         StartGame()
-        PlayARound()
+        MarkAndBet(1)
+        Press(frm.Start_Button)
         bSoundEnabled = True
         Dim dBefore As Double = dCredits
         ' "[" then nine S: 219 + 9 * 83 = 966.

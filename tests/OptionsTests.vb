@@ -17,9 +17,7 @@ Public Class OptionsTests
         StartGame()
         ChooseOptions(Sub(oDialog) Press(oDialog.SoundCheckBox), True)
         Assert.True(bSoundEnabled)
-        FastestDraw()
-        MarkCardA(0, 1)
-        Press(frm.BetOneButton)
+        MarkAndBet(1)
         Press(frm.Start_Button)
         Dim sLines() As String = oSound.ToString().Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
         Assert.Equal(20, sLines.Count(Function(s) s = "play Data\1_rcs.dat" OrElse s = "play Data\0_rcs.dat"))
@@ -71,9 +69,7 @@ Public Class OptionsTests
     Public Sub WinSoundsPlayWithSoundOn()
         StartGame()
         bSoundEnabled = True
-        frm.iMarked(0) = 5
-        frm.iTotalSpotsHit(0) = 5
-        frm.iAmountBetPerBoard(0) = 1
+        SetCard(0, 5, 5, 1)
         WhenReady(Function() frm.CenterStatusLabel.Text.StartsWith("Press The Space Bar"), Sub() PressKey(Keys.Space))
         Run("PayMe")
         Press(frm.MarkCardsButton)

@@ -17,9 +17,7 @@ Public Class StartAndPlayTests
     <Fact>
     Public Sub RoundDrawsTwentyAndPaysTheTableTimesTheBet()
         StartGame()
-        FastestDraw()
-        MarkCardA(0, 1)
-        Press(frm.BetOneButton)
+        MarkAndBet(1)
         Press(frm.Start_Button)
         Dim iHits As Integer = iDrawNumbers.Take(20).Count(Function(n) n <= 1)
         Dim dWon As Double = If(iHits > 0, dPay(1, iHits - 1), 0)
@@ -34,9 +32,7 @@ Public Class StartAndPlayTests
     <Fact>
     Public Sub RoundWithNothingWonSaysZippo()
         StartGame()
-        FastestDraw()
-        MarkCardA(0, 1)
-        Press(frm.BetOneButton)
+        MarkAndBet(1)
         Dim dWonBefore As Double
         For iRound As Integer = 1 To 50
             dWonBefore = dOverallCreditsWon
@@ -51,9 +47,7 @@ Public Class StartAndPlayTests
     <Fact>
     Public Sub BetAboveTheCreditsIsRefused()
         StartGame()
-        MarkCardA(0, 1)
-        Press(frm.BetOneButton)
-        Press(frm.BetOneButton)
+        MarkAndBet(2)
         dCredits = 1
         Press(frm.Start_Button)
         Assert.Equal({"Sorry, You need more credits."}, sMessages)
@@ -64,12 +58,8 @@ Public Class StartAndPlayTests
     <Fact>
     Public Sub PayIsTheTableTimesTheBetWithCountsCappedAtTen()
         StartGame()
-        frm.iMarked(0) = 5
-        frm.iTotalSpotsHit(0) = 4
-        frm.iAmountBetPerBoard(0) = 3
-        frm.iMarked(1) = 12
-        frm.iTotalSpotsHit(1) = 5
-        frm.iAmountBetPerBoard(1) = 1
+        SetCard(0, 5, 4, 3)
+        SetCard(1, 12, 5, 1)
         Run("PayMe")
         Assert.Equal(36, frm.dAmountWonPerBoard(0))
         Assert.Equal(5, frm.dAmountWonPerBoard(1))
@@ -88,8 +78,7 @@ Public Class StartAndPlayTests
     <Fact>
     Public Sub SpeedBarSetsThePauseBetweenNumbers()
         StartGame()
-        MarkCardA(0, 1)
-        Press(frm.BetOneButton)
+        MarkAndBet(1)
         frm.GameSpeedBar.Value = 60
         Raise(frm.GameSpeedBar, "OnScroll", EventArgs.Empty)
         Dim oWatch As Stopwatch = Stopwatch.StartNew()
@@ -101,10 +90,7 @@ Public Class StartAndPlayTests
     <Fact>
     Public Sub CloseSavesAndTheNextStartResumes()
         StartGame()
-        FastestDraw()
-        MarkCardA(0, 1)
-        Press(frm.BetOneButton)
-        Press(frm.BetOneButton)
+        MarkAndBet(2)
         Press(frm.Start_Button)
         Dim dSavedCredits As Double = dCredits
         ' Cash Out closes the window, which saves, then ends the program.
