@@ -38,9 +38,16 @@ Public Class AutoPlayTests
                                      Press(oDialog.FastModeOff)
                                      Press(oDialog.RunAutoButton)
                                  End Sub)
-        WhenReady(Function() dOverallCardsDealt >= 2, Sub() PressKey(Keys.Escape))
+        Dim sDrawShown As String = Nothing
+        Dim dDealtAtEscape As Double
+        WhenReady(Function() dOverallCardsDealt >= 2, Sub()
+                                                         sDrawShown = frm.AutoFrameLabel.Text
+                                                         dDealtAtEscape = dOverallCardsDealt
+                                                         PressKey(Keys.Escape)
+                                                     End Sub)
         Press(frm.AutoPlayButton)
-        Assert.InRange(dOverallCardsDealt, 2, 10)
+        Assert.Equal("Draw " & dDealtAtEscape & " of 200", sDrawShown)
+        Assert.Equal(dDealtAtEscape, dOverallCardsDealt)
     End Sub
 
     <Fact>
