@@ -550,6 +550,7 @@ Partial Public Class frmMainboard
 
         End If
         frmAutoPlay.ShowDialog()
+        Me.Focus()
         If bAutoCancel = True Then
             bAutoCancel = False
             bFastMode = False

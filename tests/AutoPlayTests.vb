@@ -40,14 +40,19 @@ Public Class AutoPlayTests
                                  End Sub)
         Dim sDrawShown As String = Nothing
         Dim dDealtAtEscape As Double
+        ' The board holds the keyboard focus, so a typed Escape reaches KeyDown.
+        Dim bFocusAtEscape As Boolean
         WhenReady(Function() dOverallCardsDealt >= 2, Sub()
                                                          sDrawShown = frm.AutoFrameLabel.Text
                                                          dDealtAtEscape = dOverallCardsDealt
+                                                         bFocusAtEscape = frm.ContainsFocus
                                                          PressKey(Keys.Escape)
                                                      End Sub)
+        frm.AutoPlayButton.Focus()
         Press(frm.AutoPlayButton)
         Assert.Equal("Draw " & dDealtAtEscape & " of 200", sDrawShown)
         Assert.Equal(dDealtAtEscape, dOverallCardsDealt)
+        Assert.True(bFocusAtEscape)
     End Sub
 
     <Fact>
