@@ -33,10 +33,9 @@ Namespace Microsoft.DirectX.DirectSound
 
     Public Class Buffer
         Private sFileName As String
-        Private bSound() As Byte
 
         Public Sub New(ByVal FileName As String, ByVal Description As BufferDescription, ByVal Parent As Device)
-            bSound = File.ReadAllBytes(FileName)
+            File.ReadAllBytes(FileName)
             sFileName = FileName
         End Sub
 
@@ -53,10 +52,9 @@ Namespace Microsoft.DirectX.AudioVideoPlayback
         Implements IDisposable
 
         Private sFileName As String
-        Private bSound() As Byte
 
         Public Sub New(ByVal FileName As String, ByVal AutoRun As Boolean)
-            bSound = File.ReadAllBytes(FileName)
+            File.ReadAllBytes(FileName)
             sFileName = FileName
             If AutoRun Then Console.WriteLine("midi " & sFileName)
         End Sub
@@ -66,7 +64,6 @@ Namespace Microsoft.DirectX.AudioVideoPlayback
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            bSound = Nothing
         End Sub
     End Class
 
