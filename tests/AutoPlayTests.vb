@@ -11,8 +11,7 @@ Public Class AutoPlayTests
         Dim sOffered As String = Nothing
         OnDialog(Of frmAutoPlay)(Sub(oDialog)
                                      sOffered = oDialog.AmountOfAutoPlayLabel.Text
-                                     oDialog.AutoSlider.Value = 3
-                                     Raise(oDialog.AutoSlider, "OnScroll", EventArgs.Empty)
+                                     Slide(oDialog.AutoSlider, 3)
                                      Press(oDialog.FastModeOn)
                                      Press(oDialog.RunAutoButton)
                                  End Sub)
@@ -33,8 +32,7 @@ Public Class AutoPlayTests
         StartGame()
         MarkAndBet(2)
         OnDialog(Of frmAutoPlay)(Sub(oDialog)
-                                     oDialog.AutoSlider.Value = 200
-                                     Raise(oDialog.AutoSlider, "OnScroll", EventArgs.Empty)
+                                     Slide(oDialog.AutoSlider, 200)
                                      Press(oDialog.FastModeOff)
                                      Press(oDialog.RunAutoButton)
                                  End Sub)

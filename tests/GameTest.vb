@@ -110,8 +110,10 @@ Public MustInherit Class GameTest
         Raise(frm, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
     End Sub
 
-    Protected Sub PressKey(ByVal kKey As Keys)
-        Raise(frm, "OnKeyDown", New KeyEventArgs(kKey))
+    Protected Sub PressKey(ByVal ParamArray kKeys() As Keys)
+        For Each kKey As Keys In kKeys
+            Raise(frm, "OnKeyDown", New KeyEventArgs(kKey))
+        Next
     End Sub
 
     ''' <summary>
@@ -159,8 +161,15 @@ Public MustInherit Class GameTest
     ''' The draw speed bar moved to its fastest, as a player would before a round.
     ''' </summary>
     Protected Sub FastestDraw()
-        frm.GameSpeedBar.Value = frm.GameSpeedBar.Minimum
-        Raise(frm.GameSpeedBar, "OnScroll", EventArgs.Empty)
+        Slide(frm.GameSpeedBar, frm.GameSpeedBar.Minimum)
+    End Sub
+
+    ''' <summary>
+    ''' A slider dragged to iValue.
+    ''' </summary>
+    Protected Shared Sub Slide(ByVal oBar As TrackBar, ByVal iValue As Integer)
+        oBar.Value = iValue
+        Raise(oBar, "OnScroll", EventArgs.Empty)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -18,17 +18,11 @@ Public Class KeyTests
         Assert.False(bPayNow)
     End Sub
 
-    Private Sub Type(ByVal ParamArray kKeys() As Keys)
-        For Each kKey As Keys In kKeys
-            PressKey(kKey)
-        Next
-    End Sub
-
     ' "[" then fourteen P and an H: 219 + 14 * 80 + 72 = 1411.
     Private Sub TypeGreedyCode()
-        Type(Keys.OemOpenBrackets)
-        Type(Enumerable.Repeat(Keys.P, 14).ToArray())
-        Type(Keys.H)
+        PressKey(Keys.OemOpenBrackets)
+        PressKey(Enumerable.Repeat(Keys.P, 14).ToArray())
+        PressKey(Keys.H)
     End Sub
 
     <Fact>
@@ -53,8 +47,8 @@ Public Class KeyTests
         bSoundEnabled = True
         Dim dBefore As Double = dCredits
         ' "[" then nine S: 219 + 9 * 83 = 966.
-        Type(Keys.OemOpenBrackets)
-        Type(Enumerable.Repeat(Keys.S, 9).ToArray())
+        PressKey(Keys.OemOpenBrackets)
+        PressKey(Enumerable.Repeat(Keys.S, 9).ToArray())
         TypeGreedyCode()
         Assert.Equal({"Maximum Bet allowed increased to 20"}, sMessages)
         Assert.Equal(19, frm.iMaxBet)

@@ -79,8 +79,7 @@ Public Class StartAndPlayTests
     Public Sub SpeedBarSetsThePauseBetweenNumbers()
         StartGame()
         MarkAndBet(1)
-        frm.GameSpeedBar.Value = 60
-        Raise(frm.GameSpeedBar, "OnScroll", EventArgs.Empty)
+        Slide(frm.GameSpeedBar, 60)
         Dim oWatch As Stopwatch = Stopwatch.StartNew()
         Press(frm.Start_Button)
         Assert.Equal(60, lGameSpeed)
