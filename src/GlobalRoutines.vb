@@ -1,5 +1,5 @@
 Module GlobalRoutines
-    Public Declare Function GetTickCount Lib "kernel32" () As Long
+    Public Declare Function GetTickCount Lib "kernel32" () As UInteger
     Public bByPassUnload As Boolean
     Public bToolTips As Boolean
     Public bFastMode As Boolean

@@ -629,34 +629,39 @@ Partial Public Class frmMainboard
         ' BinaryReader throws if the file ends before this layout is fully read.
         Dim r As New BinaryReader(fs)
 
-        dCredits = r.ReadDouble
-        bNewGame = r.ReadBoolean
-        bGameIsRegistered = r.ReadBoolean
-        lGameSpeed = r.ReadDouble
-        dOverallCreditsWon = r.ReadDouble
-        dOverallCreditsLost = r.ReadDouble
-        dOverallCardsDealt = r.ReadDouble
-        bSoundEnabled = r.ReadBoolean
-        SeedSwitch = r.ReadBoolean
+        Try
+            dCredits = r.ReadDouble
+            bNewGame = r.ReadBoolean
+            bGameIsRegistered = r.ReadBoolean
+            lGameSpeed = r.ReadDouble
+            dOverallCreditsWon = r.ReadDouble
+            dOverallCreditsLost = r.ReadDouble
+            dOverallCardsDealt = r.ReadDouble
+            bSoundEnabled = r.ReadBoolean
+            SeedSwitch = r.ReadBoolean
 
-        ' For each board this reads the 80 spot flags, then the bet, then the marked count, in the
-        ' same order writefile uses.
-        For F = 0 To 19
-            For I = 0 To 79
-                bSpotsMarked(F, I) = r.ReadBoolean
+            ' For each board this reads the 80 spot flags, then the bet, then the marked count, in the
+            ' same order writefile uses.
+            For F = 0 To 19
+                For I = 0 To 79
+                    bSpotsMarked(F, I) = r.ReadBoolean
+                Next
+                iAmountBetPerBoard(F) = r.ReadDouble
+                iMarked(F) = r.ReadDouble
             Next
-            iAmountBetPerBoard(F) = r.ReadDouble
-            iMarked(F) = r.ReadDouble
-        Next
-        iAmountBet = r.ReadDouble
-        For I = 0 To 79
-            iMultiMarked(I) = r.ReadDouble
-        Next
-        iActiveBoards = r.ReadDouble
-        bToolTips = r.ReadBoolean
-
-        r.Close()
-        fs.Close()
+            iAmountBet = r.ReadDouble
+            For I = 0 To 79
+                iMultiMarked(I) = r.ReadDouble
+            Next
+            iActiveBoards = r.ReadDouble
+            bToolTips = r.ReadBoolean
+        Catch ex As EndOfStreamException
+            ' A shorter file, damaged or of an older layout, keeps the values read so far and the
+            ' defaults for the rest.
+        Finally
+            r.Close()
+            fs.Close()
+        End Try
     End Sub
 
 

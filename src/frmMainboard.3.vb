@@ -39,6 +39,7 @@ Partial Public Class frmMainboard
             GenerateNumbers()
 
         Next
+        Dim gBoard As Graphics = Me.CreateGraphics
         ' The loop bound is inclusive, so iDrawAmount + 1 numbers are read from iDrawNumbers.
         For drawcount = 0 To iDrawAmount
             ' notfound becomes True when any board holds the drawn number. If it stays False, the
@@ -73,11 +74,11 @@ Partial Public Class frmMainboard
                         If iMultiMarked(DrawNumber) > 1 Then
                             rBoxLocation.X = Xholder(DrawNumber)
                             rBoxLocation.Y = YHolder(DrawNumber)
-                            Me.CreateGraphics.DrawImageUnscaledAndClipped(MultiHit, rBoxLocation)
+                            gBoard.DrawImageUnscaledAndClipped(MultiHit, rBoxLocation)
                         Else
                             rBoxLocation.X = Xholder(DrawNumber)
                             rBoxLocation.Y = YHolder(DrawNumber)
-                            Me.CreateGraphics.DrawImageUnscaledAndClipped(HitLetters(Counter), rBoxLocation)
+                            gBoard.DrawImageUnscaledAndClipped(HitLetters(Counter), rBoxLocation)
                         End If
 
                     End If
@@ -87,7 +88,7 @@ Partial Public Class frmMainboard
 
                 rBoxLocation.X = Xholder(DrawNumber)
                 rBoxLocation.Y = YHolder(DrawNumber)
-                Me.CreateGraphics.DrawImageUnscaledAndClipped(BoxHolder(DrawNumber), rBoxLocation)
+                gBoard.DrawImageUnscaledAndClipped(BoxHolder(DrawNumber), rBoxLocation)
                 If bSoundEnabled = True Then
                     PlaySound("Data\0_rcs.dat")
                 End If
@@ -103,6 +104,7 @@ Partial Public Class frmMainboard
                 End If
             End If
         Next drawcount
+        gBoard.Dispose()
         PayMe()
         bGameRunning = False
 

@@ -634,6 +634,15 @@ TopSet18.Click, TopSet19.Click, TopSet20.Click
 
         End If
 
+        ' As on Start, a full bet equal to the credits is allowed and a larger one is refused.
+        If dCredits < (iMaxBet + 1) * iActiveBoards Then
+
+            MsgBox("Sorry, You need more credits.", MsgBoxStyle.OkOnly, "Heartbreak Hotel")
+
+            Exit Sub
+
+        End If
+
         ' A full bet is iMaxBet + 1 per active board. If the current bet already equals that, the
         ' per-board amounts are left alone.
         If iAmountBet <> ((iMaxBet + 1) * iActiveBoards) Then

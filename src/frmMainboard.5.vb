@@ -208,13 +208,15 @@ MarkingDone:
         rJackPotImageBox.X = xCurrent
         rJackPotImageBox.Y = yCurrent
 
-        Me.CreateGraphics().DrawImageUnscaledAndClipped(JackPotImage, rJackPotImageBox)
+        Dim gJackPot As Graphics = Me.CreateGraphics()
+        gJackPot.DrawImageUnscaledAndClipped(JackPotImage, rJackPotImageBox)
         For ixPos = 0 To 90
             rJackPotImageBox.X = xCurrent + ixPos
             rJackPotImageBox.Y = yCurrent + ixPos
 
-            Me.CreateGraphics().DrawImageUnscaledAndClipped(JackPotImage, rJackPotImageBox)
+            gJackPot.DrawImageUnscaledAndClipped(JackPotImage, rJackPotImageBox)
         Next
+        gJackPot.Dispose()
 
     End Sub
     ''' <summary>
@@ -231,14 +233,16 @@ MarkingDone:
         rJackPotImageBox.X = xCurrent
         rJackPotImageBox.Y = yCurrent
 
-        Me.CreateGraphics().DrawImageUnscaledAndClipped(JackPotImage, rJackPotImageBox)
+        Dim gJackPot As Graphics = Me.CreateGraphics()
+        gJackPot.DrawImageUnscaledAndClipped(JackPotImage, rJackPotImageBox)
 
         For ixPos = 0 To 90
             rJackPotImageBox.X = xCurrent + ixPos
             rJackPotImageBox.Y = yCurrent - ixPos
 
-            Me.CreateGraphics().DrawImageUnscaledAndClipped(JackPotImage, rJackPotImageBox)
+            gJackPot.DrawImageUnscaledAndClipped(JackPotImage, rJackPotImageBox)
         Next
+        gJackPot.Dispose()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

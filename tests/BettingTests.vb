@@ -51,6 +51,17 @@ Public Class BettingTests
     End Sub
 
     <Fact>
+    Public Sub PlayMaxAboveTheCreditsIsRefused()
+        StartGame()
+        dCredits = 5
+        MarkCardA(0, 1)
+        Press(frm.PlayMaxButton)
+        Assert.Equal({"Sorry, You need more credits."}, sMessages)
+        Assert.Equal(0, dOverallCardsDealt)
+        Assert.Equal(5, dCredits)
+    End Sub
+
+    <Fact>
     Public Sub PlayMaxWithNoActiveCardWarns()
         StartGame()
         Raise(frm.PlayMaxButton, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))

@@ -106,6 +106,17 @@ Public Class StartAndPlayTests
         Assert.Equal("1", frm.OverallDealtLabel.Text)
         Assert.Equal("2", frm.OverallBetLabel.Text)
         Assert.True(frm.Start_Button.Enabled)
+
+        ' A save file cut short, here by its last field, resumes what it holds and is saved whole.
+        frm.Close()
+        Dim iWholeLength As Long = New FileInfo(sSaveFile).Length
+        Using fs As FileStream = File.OpenWrite(sSaveFile)
+            fs.SetLength(iWholeLength - 1)
+        End Using
+        StartGame(bKeepSave:=True)
+        Assert.Equal(Format(dSavedCredits, "###,###,###,###,##0"), frm.CreditsLabel.Text)
+        frm.Close()
+        Assert.Equal(iWholeLength, New FileInfo(sSaveFile).Length)
     End Sub
 
 End Class
