@@ -18,7 +18,6 @@ Module GlobalRoutines
     Sub delay(ByVal z As Long)
         Dim y As Long
         Dim now As Long
-        y = GetTickCount()
         y = GetTickCount() + z
         Do
             My.Application.DoEvents()

@@ -24,7 +24,7 @@ Private Sub AutoSlider_Scroll(ByVal sender As System.Object, ByVal e As System.E
 
 
     ' The clamps keep the count between 1 and dMaxAutoPlays.
-    dNumberOfPlays = CInt(AutoSlider.Value) 'Get Trackbar Value
+    dNumberOfPlays = AutoSlider.Value 'Get Trackbar Value
     If dNumberOfPlays > dMaxAutoPlays Then
         dNumberOfPlays = dMaxAutoPlays
     End If

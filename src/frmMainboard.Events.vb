@@ -23,7 +23,7 @@ TopSet18.MouseDown, TopSet19.MouseDown, TopSet20.MouseDown
 
             ' Strips the six-character "TopSet" prefix from the button name, leaving "1" to "20",
             ' which is also the Select Case value below.
-            X = CInt(CStr(CSByte(CType(sender, Button).Name.Remove(0, 6))))
+            X = CInt(CType(sender, Button).Name.Remove(0, 6))
 
             ' Blanks every tab first, so only the pressed card's tab shows an image.
             ClearTopPix()
@@ -298,16 +298,10 @@ TopSet18.MouseDown, TopSet19.MouseDown, TopSet20.MouseDown
 TopSet10.Click, TopSet11.Click, TopSet12.Click, TopSet13.Click, TopSet14.Click, TopSet15.Click, TopSet16.Click, TopSet17.Click, _
 TopSet18.Click, TopSet19.Click, TopSet20.Click
 
-        Dim ssTemp As String
-
         If bMarkingCards Then
 
             ' Same name parsing as TopSet1_MouseDown: "TopSet7" becomes "7".
-            ssTemp = CType(sender, Button).Name.Remove(0, 6)
-
-            ssTemp = CStr(CSByte(ssTemp))
-
-            iBoardnumber = CInt(ssTemp)
+            iBoardnumber = CInt(CType(sender, Button).Name.Remove(0, 6))
 
             ' Tab numbers start at 1 but iBoardnumber starts at 0, so "TopSet7" selects board 6.
             iBoardnumber -= 1
@@ -711,8 +705,6 @@ TopSet18.Click, TopSet19.Click, TopSet20.Click
     Private Sub frmMainboard_KeyDown(ByVal sender As Object, _
 ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
-        Dim Answer As Object
-
         ' Space and Escape work whether or not a game is running. The game loop reads these flags.
         If e.KeyCode = Keys.Space Then
             bPayNow = True
@@ -742,7 +734,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
                         Case 966
 
                             If bSoundEnabled = True Then PlaySound("Data\25_.dat")
-                            Answer = MsgBox("Maximum Bet allowed increased to 20", MsgBoxStyle.OkOnly, _
+                            MsgBox("Maximum Bet allowed increased to 20", MsgBoxStyle.OkOnly, _
                                                "Cheat Found")
                             ' Play Max gives iMaxBet + 1 per board, so 19 here allows 20, as the
                             ' message says.
@@ -754,7 +746,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
                         Case 1049
 
                             If bSoundEnabled = True Then PlaySound("Data\25_.dat")
-                            Answer = MsgBox("Game will now draw 21 numbers, Enjoy.", MsgBoxStyle.OkOnly, _
+                            MsgBox("Game will now draw 21 numbers, Enjoy.", MsgBoxStyle.OkOnly, _
                                                "Cheat Found")
                             ' The game draws iDrawAmount + 1 numbers, so 20 here gives 21.
                             iDrawAmount = 20
@@ -769,14 +761,14 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
                             If bSoundEnabled = True Then PlaySound("Data\25_.dat")
 
                             iPayDiff = 300
-                            Answer = MsgBox("Payout Changeable Difference Raised to 300", MsgBoxStyle.OkOnly, _
+                            MsgBox("Payout Changeable Difference Raised to 300", MsgBoxStyle.OkOnly, _
                                                "Cheat Found")
 
                         Case 1371
 
                             If bSoundEnabled = True Then PlaySound("Data\25_.dat")
                             iDrawAmount = 35
-                            Answer = MsgBox("Game will now draw " & CStr(iDrawAmount + 1) & " numbers, Enjoy.", MsgBoxStyle.OkOnly, _
+                            MsgBox("Game will now draw " & CStr(iDrawAmount + 1) & " numbers, Enjoy.", MsgBoxStyle.OkOnly, _
                                                "Cheat Found")
                             iKeysPressed = 0
                             bFoundOne = False
@@ -785,11 +777,11 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
                         Case 1411
 
                             If bSoundEnabled = True Then PlaySound("Data\25_.dat")
-                            Answer = MsgBox("Here Greedy One", MsgBoxStyle.OkOnly, "Cheat Found")
+                            MsgBox("Here Greedy One", MsgBoxStyle.OkOnly, "Cheat Found")
                             dCredits = dCredits + 200000
                             ' The credits label is updated here because this happens outside a
                             ' game round.
-                            CreditsLabel.Text = Format(CDbl(dCredits), "###,###,###,##0")
+                            CreditsLabel.Text = Format(dCredits, "###,###,###,##0")
                             iKeysPressed = 0
                             bFoundOne = False
                             bCheatReset = False
@@ -797,7 +789,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
                         Case 1586
 
                             If bSoundEnabled = True Then PlaySound("Data\25_.dat")
-                            Answer = MsgBox("Maximum Marks allowed increased to 15", MsgBoxStyle.OkOnly, _
+                            MsgBox("Maximum Marks allowed increased to 15", MsgBoxStyle.OkOnly, _
                                               "Cheat Found")
                             iMaxMarked = 15
                             iKeysPressed = 0
@@ -840,13 +832,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If bMarkingCards Then
 
-            Dim X As Integer
-            Dim Y As Integer
-
-            X = e.X
-            Y = e.Y
-
-            MarkNumbers(X, Y)
+            MarkNumbers(e.X, e.Y)
 
         End If
 
@@ -860,13 +846,9 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
     Private Sub frmMainboard_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
-        Dim x As Integer
-
-        x = e.X
-
         ' The cursor changes only inside this fixed pixel area. Outside it, the default cursor
         ' returns.
-        If x >= 35 And x <= (584) And e.Y > 117 And e.Y < (513) Then
+        If e.X >= 35 And e.X <= 584 And e.Y > 117 And e.Y < 513 Then
 
             If bMarkingCards Then
                 ' Loaded again on every mouse move over the area. The path is relative to the

@@ -135,7 +135,7 @@ Partial Public Class frmMainboard
                 ' For example, 12 spots marked with 7 hit reads dPay(9, 6) times that board's bet.
                 If HitAmount > 10 Then HitAmount = 10
                 If MarkAmount > 10 Then MarkAmount = 10
-                dAmountWonPerBoard(DrawHits) = (iAmountBetPerBoard(DrawHits) * dPay((MarkAmount - 1), (HitAmount - 1)))
+                dAmountWonPerBoard(DrawHits) = iAmountBetPerBoard(DrawHits) * dPay(MarkAmount - 1, HitAmount - 1)
                 If dAmountWonPerBoard(DrawHits) > 0 And bFastMode = False Then
                     SetPayOutAmount(DrawHits, Format(dAmountWonPerBoard(DrawHits), "##,###,##0"))
                 End If
@@ -288,8 +288,6 @@ Partial Public Class frmMainboard
         Me.Invalidate(rBackRedraw)
         Me.Update()
         AmountWonLabel.Text = ""
-        Dim marked As Bitmap
-        marked = My.Resources.marked
 
 
         For counter = 0 To 79
@@ -578,7 +576,6 @@ Partial Public Class frmMainboard
             End If
 
             ' Every up, down or even report compares against this starting balance.
-            dStartingCredits = 0
             dStartingCredits = dCredits
             CenterStatusLabel.Text = "Press Escape to exit Auto-Play"
             If dNumberOfPlays > 1 Then
@@ -738,47 +735,47 @@ Partial Public Class frmMainboard
     ''' The top controls are enabled and shown together, then ResetTopPix runs.
     ''' </summary>
     Public Sub EnableTopSet(ByVal bState As Boolean)
-        TopSet1.Enabled() = bState
-        TopSet2.Enabled() = bState
-        TopSet3.Enabled() = bState
-        TopSet4.Enabled() = bState
-        TopSet5.Enabled() = bState
-        TopSet6.Enabled() = bState
-        TopSet7.Enabled() = bState
-        TopSet8.Enabled() = bState
-        TopSet9.Enabled() = bState
-        TopSet10.Enabled() = bState
-        TopSet11.Enabled() = bState
-        TopSet12.Enabled() = bState
-        TopSet13.Enabled() = bState
-        TopSet14.Enabled() = bState
-        TopSet15.Enabled() = bState
-        TopSet16.Enabled() = bState
-        TopSet17.Enabled() = bState
-        TopSet18.Enabled() = bState
-        TopSet19.Enabled() = bState
-        TopSet20.Enabled() = bState
+        TopSet1.Enabled = bState
+        TopSet2.Enabled = bState
+        TopSet3.Enabled = bState
+        TopSet4.Enabled = bState
+        TopSet5.Enabled = bState
+        TopSet6.Enabled = bState
+        TopSet7.Enabled = bState
+        TopSet8.Enabled = bState
+        TopSet9.Enabled = bState
+        TopSet10.Enabled = bState
+        TopSet11.Enabled = bState
+        TopSet12.Enabled = bState
+        TopSet13.Enabled = bState
+        TopSet14.Enabled = bState
+        TopSet15.Enabled = bState
+        TopSet16.Enabled = bState
+        TopSet17.Enabled = bState
+        TopSet18.Enabled = bState
+        TopSet19.Enabled = bState
+        TopSet20.Enabled = bState
 
-        TopSet1.Visible() = bState
-        TopSet2.Visible() = bState
-        TopSet3.Visible() = bState
-        TopSet4.Visible() = bState
-        TopSet5.Visible() = bState
-        TopSet6.Visible() = bState
-        TopSet7.Visible() = bState
-        TopSet8.Visible() = bState
-        TopSet9.Visible() = bState
-        TopSet10.Visible() = bState
-        TopSet11.Visible() = bState
-        TopSet12.Visible() = bState
-        TopSet13.Visible() = bState
-        TopSet14.Visible() = bState
-        TopSet15.Visible() = bState
-        TopSet16.Visible() = bState
-        TopSet17.Visible() = bState
-        TopSet18.Visible() = bState
-        TopSet19.Visible() = bState
-        TopSet20.Visible() = bState
+        TopSet1.Visible = bState
+        TopSet2.Visible = bState
+        TopSet3.Visible = bState
+        TopSet4.Visible = bState
+        TopSet5.Visible = bState
+        TopSet6.Visible = bState
+        TopSet7.Visible = bState
+        TopSet8.Visible = bState
+        TopSet9.Visible = bState
+        TopSet10.Visible = bState
+        TopSet11.Visible = bState
+        TopSet12.Visible = bState
+        TopSet13.Visible = bState
+        TopSet14.Visible = bState
+        TopSet15.Visible = bState
+        TopSet16.Visible = bState
+        TopSet17.Visible = bState
+        TopSet18.Visible = bState
+        TopSet19.Visible = bState
+        TopSet20.Visible = bState
         ResetTopPix()
     End Sub
 

@@ -13,27 +13,27 @@ Partial Public Class frmMainboard
         For x = 0 To 9
             Xholder(x) = 33 + xCoor
             YHolder(x) = 117
-            xCoor = (56) + xCoor
+            xCoor = 56 + xCoor
         Next
         xCoor = 0
         For x = 10 To 19
             Xholder(x) = 33 + xCoor
             YHolder(x) = 163
-            xCoor = (56) + xCoor
+            xCoor = 56 + xCoor
         Next
 
         xCoor = 0
         For x = 20 To 29
             Xholder(x) = 33 + xCoor
             YHolder(x) = 211
-            xCoor = (56) + xCoor
+            xCoor = 56 + xCoor
         Next
 
         xCoor = 0
         For x = 30 To 39
             Xholder(x) = 33 + xCoor
             YHolder(x) = 258
-            xCoor = (56) + xCoor
+            xCoor = 56 + xCoor
         Next
 
 
@@ -43,7 +43,7 @@ Partial Public Class frmMainboard
         For x = 40 To 49
             Xholder(x) = 33 + xCoor
             YHolder(x) = 333
-            xCoor = (56) + xCoor
+            xCoor = 56 + xCoor
         Next
 
 
@@ -51,21 +51,21 @@ Partial Public Class frmMainboard
         For x = 50 To 59
             Xholder(x) = 33 + xCoor
             YHolder(x) = 380
-            xCoor = (56) + xCoor
+            xCoor = 56 + xCoor
         Next
 
         xCoor = 0
         For x = 60 To 69
             Xholder(x) = 33 + xCoor
             YHolder(x) = 427
-            xCoor = (56) + xCoor
+            xCoor = 56 + xCoor
         Next
 
         xCoor = 0
         For x = 70 To 79
             Xholder(x) = 33 + xCoor
             YHolder(x) = 473
-            xCoor = (56) + xCoor
+            xCoor = 56 + xCoor
         Next
         ' BoxHolder(i) holds the image for spot number i + 1.
         BoxHolder(0) = My.Resources.n1
@@ -194,7 +194,7 @@ Partial Public Class frmMainboard
         HitLetters(18) = My.Resources.HitS
         HitLetters(19) = My.Resources.HitT
 
-        check = My.Resources.marked
+        Check = My.Resources.marked
         MultiCheck = My.Resources.MarkedMulti
         MultiHit = My.Resources.MarkedMultilit
 
