@@ -481,10 +481,10 @@ Partial Public Class frmMainboard
         ' This rectangle covers the whole spot grid from PopulateCoor. The last column starts at
         ' 33 + 9 * 56 = 537 and ends at 588, inside 29 + 566 = 595. The last row starts at 473 and
         ' ends at 515, inside 111 + 412 = 523.
-        rBackRedraw.Width = 566
-        rBackRedraw.Height = 412
-        rBackRedraw.X = 29
-        rBackRedraw.Y = 111
+        rBackRedraw.Width = BackCoor.W
+        rBackRedraw.Height = BackCoor.H
+        rBackRedraw.X = BackCoor.X
+        rBackRedraw.Y = BackCoor.Y
 
         ' Each spot box uses the same 51 by 42 size.
         rBoxLocation.Width = BoxCoor.W
