@@ -35,7 +35,7 @@ Private Sub AutoSlider_Scroll(ByVal sender As System.Object, ByVal e As System.E
 
 End Sub
 
-    'Called by Frmgame
+    'Called by frmMainboard
 Public Sub RefreshAutoPlay(ByVal ACredits As Double, ByVal ATotalBet As Integer)
     AutoPlayCredits = ACredits
     iAutoTotalBet = ATotalBet 'Transfer Total Bet To AutoPlay

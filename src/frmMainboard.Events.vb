@@ -335,7 +335,7 @@ TopSet18.Click, TopSet19.Click, TopSet20.Click
         ' start.
         bCheatReset = True
         bFoundOne = False
-        iKeysPressed = 0
+        iKeyCodeSum = 0
         bEnteringCheats = False
 
     End Sub
@@ -690,7 +690,7 @@ TopSet18.Click, TopSet19.Click, TopSet20.Click
 
         On Error Resume Next
 
-        iKeysPressed += X
+        iKeyCodeSum += X
 
     End Sub
 
@@ -729,7 +729,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
                     ' Each case value is a target for the sum of the key codes typed since entry
                     ' began.
-                    Select Case iKeysPressed
+                    Select Case iKeyCodeSum
 
                         Case 966
 
@@ -739,7 +739,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
                             ' Play Max gives iMaxBet + 1 per board, so 19 here allows 20, as the
                             ' message says.
                             iMaxBet = 19
-                            iKeysPressed = 0
+                            iKeyCodeSum = 0
                             bFoundOne = False
                             bCheatReset = False
 
@@ -750,11 +750,11 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
                                                "Cheat Found")
                             ' The game draws iDrawAmount + 1 numbers, so 20 here gives 21.
                             iDrawAmount = 20
-                            iKeysPressed = 0
+                            iKeyCodeSum = 0
                             bFoundOne = False
                             bCheatReset = False
 
-                        ' Unlike the other codes, this one leaves iKeysPressed and bCheatReset as
+                        ' Unlike the other codes, this one leaves iKeyCodeSum and bCheatReset as
                         ' they are, so later keys keep adding to the same sum.
                         Case 1294
 
@@ -770,7 +770,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
                             iDrawAmount = 35
                             MsgBox("Game will now draw " & CStr(iDrawAmount + 1) & " numbers, Enjoy.", MsgBoxStyle.OkOnly, _
                                                "Cheat Found")
-                            iKeysPressed = 0
+                            iKeyCodeSum = 0
                             bFoundOne = False
                             bCheatReset = False
 
@@ -782,7 +782,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
                             ' The credits label is updated here because this happens outside a
                             ' game round.
                             CreditsLabel.Text = Format(dCredits, "###,###,###,##0")
-                            iKeysPressed = 0
+                            iKeyCodeSum = 0
                             bFoundOne = False
                             bCheatReset = False
 
@@ -792,7 +792,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
                             MsgBox("Maximum Marks allowed increased to 15", MsgBoxStyle.OkOnly, _
                                               "Cheat Found")
                             iMaxMarked = 15
-                            iKeysPressed = 0
+                            iKeyCodeSum = 0
                             bFoundOne = False
                             bCheatReset = False
 

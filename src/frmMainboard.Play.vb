@@ -15,7 +15,7 @@ Partial Public Class frmMainboard
         Dim gamecount As Integer
         Dim drawcount As Integer
         Dim DrawNumber As Integer
-        Dim notfound As Boolean
+        Dim found As Boolean
 
 
         ClearBoard()
@@ -42,9 +42,9 @@ Partial Public Class frmMainboard
         Dim gBoard As Graphics = Me.CreateGraphics
         ' The loop bound is inclusive, so iDrawAmount + 1 numbers are read from iDrawNumbers.
         For drawcount = 0 To iDrawAmount
-            ' notfound becomes True when any board holds the drawn number. If it stays False, the
+            ' found becomes True when any board holds the drawn number. If it stays False, the
             ' number is shown as a miss with its plain box image.
-            notfound = False
+            found = False
 
             DrawNumber = iDrawNumbers(drawcount)
 
@@ -54,7 +54,7 @@ Partial Public Class frmMainboard
                 If iMarked(Counter) > 1 Then
                     If bSpotsMarked(Counter, DrawNumber) = True Then
 
-                        notfound = True
+                        found = True
 
 
                         If bSoundEnabled = True Then
@@ -84,7 +84,7 @@ Partial Public Class frmMainboard
                     End If
                 End If
             Next
-            If notfound = False Then
+            If found = False Then
 
                 rBoxLocation.X = Xholder(DrawNumber)
                 rBoxLocation.Y = YHolder(DrawNumber)
@@ -116,16 +116,16 @@ Partial Public Class frmMainboard
     Private Sub PayMe()
 
         Dim TotalAmount As Double
-        Dim HitAmount As Integer, MarkAmount As Integer, DrawHits As Integer
+        Dim HitAmount As Integer, MarkAmount As Integer, Board As Integer
         Dim Jackpot As Boolean
         Jackpot = False
         TotalAmount = 0
-        For DrawHits = 0 To 19
+        For Board = 0 To 19
             ' Boards with no hits are skipped. Their dAmountWonPerBoard keeps the zero set by
             ' ClearBoard or ResetToMark.
-            If iTotalSpotsHit(DrawHits) > 0 Then
-                HitAmount = iTotalSpotsHit(DrawHits)
-                MarkAmount = iMarked(DrawHits)
+            If iTotalSpotsHit(Board) > 0 Then
+                HitAmount = iTotalSpotsHit(Board)
+                MarkAmount = iMarked(Board)
 
                 ' A jackpot means every marked spot was hit on a board with at least four spots.
                 If HitAmount >= MarkAmount And MarkAmount > 3 Then
@@ -135,12 +135,12 @@ Partial Public Class frmMainboard
                 ' For example, 12 spots marked with 7 hit reads dPay(9, 6) times that board's bet.
                 If HitAmount > 10 Then HitAmount = 10
                 If MarkAmount > 10 Then MarkAmount = 10
-                dAmountWonPerBoard(DrawHits) = iAmountBetPerBoard(DrawHits) * dPay(MarkAmount - 1, HitAmount - 1)
-                If dAmountWonPerBoard(DrawHits) > 0 And bFastMode = False Then
-                    SetPayOutAmount(DrawHits, Format(dAmountWonPerBoard(DrawHits), "##,###,##0"))
+                dAmountWonPerBoard(Board) = iAmountBetPerBoard(Board) * dPay(MarkAmount - 1, HitAmount - 1)
+                If dAmountWonPerBoard(Board) > 0 And bFastMode = False Then
+                    SetPayOutAmount(Board, Format(dAmountWonPerBoard(Board), "##,###,##0"))
                 End If
             End If
-        Next DrawHits
+        Next Board
         Dim Counter As Double
         For Counter = 0 To 19
             TotalAmount += dAmountWonPerBoard(Counter)
@@ -155,50 +155,50 @@ Partial Public Class frmMainboard
         End If
 
 
-        Dim Diggie As Integer
+        Dim CountStep As Integer
         Dim Segpick As Integer
         If Not (bFastMode = True And bAutoPlayMode = True) Then
 
-            ' Diggie is the step of the visual count-up and Segpick picks the seg_N.mid tune. For
+            ' CountStep is the step of the visual count-up and Segpick picks the seg_N.mid tune. For
             ' example, 2,500 counts in steps of 13, which is about 193 ticks of 64 each.
             Select Case TotalAmount
                 Case 1 To 100
-                    Diggie = 1
+                    CountStep = 1
                 Case 101 To 200
-                    Diggie = 2
+                    CountStep = 2
                     Segpick = 1
                 Case 201 To 300
-                    Diggie = 1
+                    CountStep = 1
                     Segpick = 1
                 Case 301 To 400
-                    Diggie = 1
+                    CountStep = 1
                     Segpick = 1
                 Case 401 To 1000
-                    Diggie = 3
+                    CountStep = 3
                     Segpick = 0
                 Case 1001 To 2000
-                    Diggie = 10
+                    CountStep = 10
                     Segpick = 0
                 Case 2001 To 3000
-                    Diggie = 13
+                    CountStep = 13
                     Segpick = 0
                 Case 3001 To 4000
-                    Diggie = 20
+                    CountStep = 20
                     Segpick = 2
                 Case 4001 To 5000
-                    Diggie = 30
+                    CountStep = 30
                     Segpick = 3
                 Case 5001 To 10000
-                    Diggie = 40
+                    CountStep = 40
                     Segpick = 4
                 Case 10001 To 30000
-                    Diggie = 50
+                    CountStep = 50
                     Segpick = 5
                 Case 30001 To 60000
-                    Diggie = 60
+                    CountStep = 60
                     Segpick = 6
                 Case Is > 60000
-                    Diggie = 70
+                    CountStep = 70
                     Segpick = 7
             End Select
 
@@ -217,7 +217,7 @@ Partial Public Class frmMainboard
 
             ' During this loop only the labels show dCredits + Counter. The real credit is added
             ' once after the loop, so breaking out early loses nothing.
-            For Counter = 0 To TotalAmount Step Diggie
+            For Counter = 0 To TotalAmount Step CountStep
                 If bSoundEnabled = True Then
                     PlaySound("Data\newmoney2.wav")
                 End If
@@ -311,11 +311,11 @@ Partial Public Class frmMainboard
         ResetDisplays()
     End Sub
     Private Sub ResetDisplays()
-        Dim Spotter As Integer
-        For Spotter = 0 To 19
-            SetMarkedCaption(Spotter, CStr(iMarked(Spotter)))
-            SetPayOutAmount(Spotter, "")
-            SetTopHitLabel(Spotter, "")
+        Dim Board As Integer
+        For Board = 0 To 19
+            SetMarkedCaption(Board, CStr(iMarked(Board)))
+            SetPayOutAmount(Board, "")
+            SetTopHitLabel(Board, "")
         Next
 
         AmountWonLabel.Text = ""

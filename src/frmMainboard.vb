@@ -43,8 +43,8 @@ Partial Public Class frmMainboard
     'Temp sound enable
     Public bTempSoundenabled As Boolean
 
-    'Keys pressed counter
-    Public iKeysPressed As Integer
+    'Sum of the key codes typed for a cheat
+    Public iKeyCodeSum As Integer
 
     'Cheat Reset
     Public bCheatReset As Boolean
