@@ -12,16 +12,6 @@ Partial Public Class frmMainboard
     Inherits System.Windows.Forms.Form
 
 
-#Region " Credits Routines "
-
-#Region "Audio Object Loader"
-#End Region
-
-#End Region
-
-#Region "Card Platter"
-#End Region
-
     Private JackPotImage As Object
 
 #Region "Card Marking Code"

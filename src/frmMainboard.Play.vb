@@ -306,7 +306,6 @@ Partial Public Class frmMainboard
         AmountBetLabel.Text = CStr(iTotalBet)
 
         Array.Clear(dAmountWonPerBoard, 0, 20)
-        ' iTotalSpotsHit must hold at least 80 entries, or Array.Clear throws.
         Array.Clear(iTotalSpotsHit, 0, 80)
         ResetDisplays()
     End Sub

@@ -22,10 +22,6 @@ Partial Public Class frmMainboard
 
     'Set up board variables
     Private Xholder(80) As Integer
-    ''' <summary>
-    ''' A Visual Basic array bound is the upper index, so Xholder above and YHolder each hold 81
-    ''' entries (0 to 80), while BoxString holds 80 (0 to 79).
-    ''' </summary>
     Private YHolder(80) As Integer
     Private BoxString(79) As String
     Private iDrawAmount As Integer
@@ -69,10 +65,6 @@ Partial Public Class frmMainboard
 
     'Graphic Objects Holder
     Private BoxHolder(79)
-    ''' <summary>
-    ''' These fields have no As clause, so they are Object and every member call on them is late
-    ''' bound. Option Strict On would reject these declarations.
-    ''' </summary>
     Private Check
     Private HitCheck
     Private MultiCheck
@@ -80,9 +72,6 @@ Partial Public Class frmMainboard
 
     'Arrays to hold marked and hit numbers, red rectangles
     Private MarkedLetters(19)
-    ''' <summary>
-    ''' Like the holders above, both arrays are untyped Object, with 20 entries each (0 to 19).
-    ''' </summary>
     Private HitLetters(19)
 
     'Holder for MultiHit
@@ -104,9 +93,6 @@ Partial Public Class frmMainboard
     Public bSpotsMarked(19, 79) As Boolean
     'boards total spots marked
     Public iTotalMarked(19) As Integer
-    ''' <summary>
-    ''' This array has twenty entries, indices 0 to 19, one per board like iTotalMarked above.
-    ''' </summary>
     Public iMarked(19) As Integer
     'Was the spot marked a hit
     Public bSpotsHit(19, 79) As Boolean
@@ -128,10 +114,6 @@ Partial Public Class frmMainboard
 
     'active boards
     Public iActiveBoards As Integer
-    ''' <summary>
-    ''' Boolean arrays start all False, so no board is enabled until code sets its entry, and
-    ''' iActiveBoards starts at 0.
-    ''' </summary>
     Private bEnableBoard(19) As Boolean
 
     'Max Bet
@@ -144,10 +126,6 @@ Partial Public Class frmMainboard
 
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' InitializeComponent must run before anything touches a control. Until it assigns them, every
-    ''' WithEvents field is Nothing and no Handles-clause handler is attached.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
